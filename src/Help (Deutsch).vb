@@ -1,0 +1,3 @@
+Public Class Help__Deutsch_
+
+End Class
