@@ -38,8 +38,7 @@ Public Class Form1
             Farbe = "ff0000"
         End If
 
-        ' Only the names listed here are converted; any other name would pass through unchanged
-        ' into the output string.
+        ' The names listed here are converted; any other name is turned into "#RRGGBB" below.
         If Farbe = "Blue" Then
             Farbe = "0000ff"
         End If
@@ -90,6 +89,10 @@ Public Class Form1
 
         If Farbe = "Fuchsia" Then
             Farbe = "FF00FF"
+        End If
+
+        If Farbe = System.Drawing.ColorTranslator.ToHtml(Farbe2) AndAlso Not Farbe.StartsWith("#") Then
+            Farbe = System.Drawing.ColorTranslator.ToHtml(Color.FromArgb(Farbe2.ToArgb()))
         End If
 
         ' This drops the leading "#", e.g. "#1A2B3C" becomes "1A2B3C".

@@ -51,6 +51,9 @@ Public Class Form1Tests
             Assert.Equal("Hi", form.lbl_preview.Text)
             Assert.Equal(Color.Red, form.lbl_preview.ForeColor)
             Assert.Equal({"255", "0", "0"}, {form.lbl_rgb1.Text, form.lbl_rgb2.Text, form.lbl_rgb3.Text})
+            form.ColorDialog1.Color = Color.Orange
+            form.cmd_create.PerformClick()
+            Assert.Equal("|cffFFA500Hi|r", form.txt_fin.Text)
         End Using
     End Sub
 
