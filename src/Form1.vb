@@ -1,8 +1,6 @@
 Public Class Form1
     Dim Farbe As String
     Dim Farbe2 As Color
-    Dim Farbe3 As String
-    Dim rgb As String
 
     Private Sub cmd_color_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_color.Click
         ' The dialog result is not checked, so a cancel keeps the previously chosen colour.
