@@ -100,7 +100,7 @@ Public Class Form1
 
         ' For red and the text "Hi" this gives "|cffff0000Hi|r"; the fixed "ff" goes before the
         ' six hex digits.
-        txt_fin.Text = "|cff" & Farbe.ToString & txt_text.Text & "|r"
+        txt_fin.Text = "|cff" & Farbe & txt_text.Text & "|r"
         lbl_preview.Text = txt_text.Text
         ' The preview uses the dialog colour itself, not the converted string.
         lbl_preview.ForeColor = ColorDialog1.Color
